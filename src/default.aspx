@@ -1,4 +1,4 @@
-<%@ Page Language="vb" AutoEventWireup="false" CodeFile="default.aspx.vb" Inherits="admin_powershellscripts_default" EnableViewState="True" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="vb" AutoEventWireup="false" CodeBehind="default.aspx.vb" Inherits="admin_powershellscripts_default" EnableViewState="True" ViewStateEncryptionMode="Always" %>
 
 <%@ Register TagPrefix="telerik" Namespace="Telerik.Web.UI" Assembly="Telerik.Web.UI" %>
 
